@@ -23,7 +23,7 @@ Public Class TroubleShooting
     Private Sub ButtonDriverInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDriverInstall.Click
         'open explorer with correct path for the drivers
         Try
-            Diagnostics.Process.Start("explorer.exe ", (System.Windows.Forms.Application.StartupPath + "\USB_driver\"))
+            Diagnostics.Process.Start("explorer.exe", Path.Combine(System.Windows.Forms.Application.StartupPath, "USB_driver"))
         Catch
         End Try
     End Sub
