@@ -117,12 +117,12 @@ Public Class JobsTests
         Dim log = Environment.GetEnvironmentVariable("STUBS_LOG")
         IO.File.AppendAllText(log, "")
         Dim before = IO.File.ReadAllText(log).Length
+        Dim opened = "devmgmt.msc: Device manager opened"
         trouble.ButtonDevManager.PerformClick()
-        trouble.ButtonDriverInstall.PerformClick()
+        Assert.Contains(opened, Added(log, before, opened))
         Dim folder = "explorer.exe: " + Application.StartupPath + "/USB_driver"
-        Dim said = Added(log, before, folder)
-        Assert.Contains("devmgmt.msc: Device manager opened", said)
-        Assert.Contains(folder, said)
+        trouble.ButtonDriverInstall.PerformClick()
+        Assert.Contains(folder, Added(log, before, folder))
         trouble.Close()
     End Sub
 
