@@ -5,7 +5,7 @@ Imports System.IO
 Public Class TroubleShooting
 
     'need to load only after the main form is loaded
-    Private Sub OnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub TroubleShooting_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         'Display the local path
         LabelPathInstalled.Text = "Executable directory: " + System.Windows.Forms.Application.StartupPath
         ' Reading My.Forms.DMCom creates a default instance if none exists yet.
