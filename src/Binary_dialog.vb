@@ -1,7 +1,5 @@
 Public Class Binary_dialog
 
-    Dim test As Byte
-
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
