@@ -26,9 +26,9 @@ Partial Class TroubleShooting
         Dim Label6 As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TroubleShooting))
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBoxPortsList = New System.Windows.Forms.TextBox()
         Me.ButtonDriverInstall = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButtonUpdatePortsList = New System.Windows.Forms.Button()
         Me.ButtonDevManager = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.LabelPathInstalled = New System.Windows.Forms.Label()
@@ -69,9 +69,9 @@ Partial Class TroubleShooting
         '
         'SplitContainer1.Panel1
         '
-        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBoxPortsList)
         Me.SplitContainer1.Panel1.Controls.Add(Me.ButtonDriverInstall)
-        Me.SplitContainer1.Panel1.Controls.Add(Me.Button1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.ButtonUpdatePortsList)
         Me.SplitContainer1.Panel1.Controls.Add(Me.ButtonDevManager)
         Me.SplitContainer1.Panel1.Controls.Add(Me.Label3)
         Me.SplitContainer1.Panel1.Controls.Add(Me.LabelLocalPath)
@@ -93,13 +93,13 @@ Partial Class TroubleShooting
         Me.SplitContainer1.SplitterDistance = 367
         Me.SplitContainer1.TabIndex = 0
         '
-        'TextBox1
+        'TextBoxPortsList
         '
-        Me.TextBox1.Location = New System.Drawing.Point(201, 54)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(100, 81)
-        Me.TextBox1.TabIndex = 2
+        Me.TextBoxPortsList.Location = New System.Drawing.Point(201, 54)
+        Me.TextBoxPortsList.Multiline = True
+        Me.TextBoxPortsList.Name = "TextBoxPortsList"
+        Me.TextBoxPortsList.Size = New System.Drawing.Size(100, 81)
+        Me.TextBoxPortsList.TabIndex = 2
         '
         'ButtonDriverInstall
         '
@@ -110,15 +110,15 @@ Partial Class TroubleShooting
         Me.ButtonDriverInstall.Text = "USB Driver installation"
         Me.ButtonDriverInstall.UseVisualStyleBackColor = True
         '
-        'Button1
+        'ButtonUpdatePortsList
         '
-        Me.Button1.Location = New System.Drawing.Point(15, 54)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(160, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Update serial ports list"
-        Me.ToolTip1.SetToolTip(Me.Button1, "Check if you can make the port appear when you plug the cable")
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.ButtonUpdatePortsList.Location = New System.Drawing.Point(15, 54)
+        Me.ButtonUpdatePortsList.Name = "ButtonUpdatePortsList"
+        Me.ButtonUpdatePortsList.Size = New System.Drawing.Size(160, 23)
+        Me.ButtonUpdatePortsList.TabIndex = 1
+        Me.ButtonUpdatePortsList.Text = "Update serial ports list"
+        Me.ToolTip1.SetToolTip(Me.ButtonUpdatePortsList, "Check if you can make the port appear when you plug the cable")
+        Me.ButtonUpdatePortsList.UseVisualStyleBackColor = True
         '
         'ButtonDevManager
         '
@@ -267,8 +267,8 @@ Partial Class TroubleShooting
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPortsList As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonUpdatePortsList As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label

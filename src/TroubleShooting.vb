@@ -28,18 +28,18 @@ Public Class TroubleShooting
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub ButtonUpdatePortsList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdatePortsList.Click
         Dim Values() As String = SerialPort.GetPortNames()
         Dim i As Integer
 
         ' Cleared first so repeated clicks show only the ports present now.
-        TextBox1.Clear()
+        TextBoxPortsList.Clear()
 
         'list all available serial ports
         For i = 0 To Values.Length - 1
             ' Each name is preceded by a newline, so the list starts with a blank line; with no
             ' ports the box stays empty.
-            TextBox1.Text += Environment.NewLine + Values(i)
+            TextBoxPortsList.Text += Environment.NewLine + Values(i)
         Next
 
     End Sub

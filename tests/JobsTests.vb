@@ -110,9 +110,9 @@ Public Class JobsTests
         Assert.Equal("Executable directory: " + Application.StartupPath, trouble.LabelPathInstalled.Text)
         Assert.Equal("User directory: " + Forms.DMCom.LocalPath, trouble.LabelLocalPath.Text)
 
-        trouble.Button1.PerformClick()
-        trouble.Button1.PerformClick()
-        Assert.Single(trouble.TextBox1.Lines, BoardPort)
+        trouble.ButtonUpdatePortsList.PerformClick()
+        trouble.ButtonUpdatePortsList.PerformClick()
+        Assert.Single(trouble.TextBoxPortsList.Lines, BoardPort)
 
         Dim log = Environment.GetEnvironmentVariable("STUBS_LOG")
         IO.File.AppendAllText(log, "")
